@@ -63,6 +63,10 @@ Partial Public Class Form1
         'ti= delta t of individual iterations
         'photon direction of travel and distance from origin
 
+        If Not IsNumeric(TextBox1.Text) Or Not IsNumeric(TextBox4.Text) Or Not IsNumeric(TextBox8.Text) Or (t = 0 And Not IsNumeric(TextBox7.Text)) Then
+            Exit Sub
+        End If
+
         ti = CDbl(TextBox1.Text)
         i = CInt(TextBox4.Text)
 

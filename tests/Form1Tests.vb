@@ -33,6 +33,13 @@ Public Class Form1Tests
     Public Sub Compute_AdvancesPathAndKeepsFirstSy()
         Using form As New Form1
             form.Show()
+            Ctl(form, "TextBox1").Text = ""
+            Ctl(form, "TextBox4").Text = "ten"
+            Compute(form)
+            Assert.Equal("", Ctl(form, "Label20").Text)
+
+            Ctl(form, "TextBox1").Text = "1"
+            Ctl(form, "TextBox4").Text = "10"
             Compute(form)
             Assert.Equal(1, Value(form, "Label20"))
             Assert.Equal(10, Value(form, "Label21"))

@@ -44,7 +44,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ggm = 4.94 * (10 ^ -6)
-        pi = 3.1415926535897931
+        pi = Math.PI
         tpi = 2 * pi
         dpr = 360 / tpi
 

@@ -1,4 +1,4 @@
-Imports system.math
+Imports System.Math
 Partial Public Class Form1
     Dim x, y As Double
     Dim px, py As Double

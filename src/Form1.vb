@@ -176,7 +176,6 @@ Partial Public Class Form1
 
 
         'output results
-        'output results
         Label85.Text = CStr(dxcao)
         Label86.Text = CStr(dxca)
         Label87.Text = CStr(ddxca)
